@@ -43,14 +43,41 @@ Namespace ComponentFactory.Krypton.Toolkit
         Right = 8
     End Enum
 
-    ''' <summary>Back colours and image of a state; KryptonPanel paints Color1 and Image.</summary>
     Public Class PaletteBack
-        Public Property Color1 As Color
+        Public Overridable Property Color1 As Color
         Public Property Color2 As Color
         Public Property ColorStyle As PaletteColorStyle
-        Public Property Image As Image
+        Public Overridable Property Image As Image
         Public Property ImageAlign As PaletteRectangleAlign
         Public Property ImageStyle As PaletteImageStyle
+    End Class
+
+    ''' <summary>Back of a panel: Color1 and Image are the panel's BackColor and BackgroundImage.</summary>
+    Public Class PaletteControlBack
+        Inherits PaletteBack
+        Private ReadOnly _owner As Control
+
+        Public Sub New(owner As Control)
+            _owner = owner
+        End Sub
+
+        Public Overrides Property Color1 As Color
+            Get
+                Return _owner.BackColor
+            End Get
+            Set(value As Color)
+                _owner.BackColor = value
+            End Set
+        End Property
+
+        Public Overrides Property Image As Image
+            Get
+                Return _owner.BackgroundImage
+            End Get
+            Set(value As Image)
+                _owner.BackgroundImage = value
+            End Set
+        End Property
     End Class
 
     Public Class PaletteBorder
@@ -138,14 +165,12 @@ Namespace ComponentFactory.Krypton.Toolkit
     Public Class KryptonPanel
         Inherits Panel
         Implements ISupportInitialize
-        Public ReadOnly Property StateCommon As New PaletteBack
+        Public ReadOnly Property StateCommon As PaletteBack
 
-        Protected Overrides Sub OnPaintBackground(e As PaintEventArgs)
-            MyBase.OnPaintBackground(e)
-            Using brush As New SolidBrush(StateCommon.Color1)
-                e.Graphics.FillRectangle(brush, ClientRectangle)
-            End Using
-            If StateCommon.Image IsNot Nothing Then e.Graphics.DrawImage(StateCommon.Image, 0, 0)
+        Public Sub New()
+            StateCommon = New PaletteControlBack(Me)
+            SetStyle(ControlStyles.SupportsTransparentBackColor, True)
+            BackgroundImageLayout = ImageLayout.None
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
@@ -156,7 +181,7 @@ Namespace ComponentFactory.Krypton.Toolkit
     End Class
 
     ''' <summary>
-    ''' A group holds its controls in Panel, which paints StateCommon.Back. Panel takes the group's
+    ''' A group holds its controls in Panel, whose back is StateCommon.Back. Panel takes the group's
     ''' size at once, also while layout is suspended, so that anchored controls keep their place.
     ''' </summary>
     Public Class KryptonGroup

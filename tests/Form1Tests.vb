@@ -64,8 +64,8 @@ Public Class Form1Tests
         Assert.True(form.KryptonGroup2.Visible AndAlso form.panAktual.Visible AndAlso form.panAktiv.Visible AndAlso form.KryptonGroup4.Visible)
         Assert.Equal("Kontrola nové verze programu", form.KryptonLabel3.Text)
         Assert.Equal("Aktivovat program", form.btnAktivovat.Text)
-        Using shot As New Bitmap(form.KryptonGroup4.Panel.Width, form.KryptonGroup4.Panel.Height)
-            form.KryptonGroup4.Panel.DrawToBitmap(shot, New Rectangle(Point.Empty, shot.Size))
+        Using shot As New Bitmap(form.KryptonGroup4.Width, form.KryptonGroup4.Height), screen = Graphics.FromImage(shot)
+            screen.CopyFromScreen(form.KryptonGroup4.PointToScreen(Point.Empty), Point.Empty, shot.Size)
             Assert.Equal(Color.FromArgb(244, 244, 244).ToArgb(), shot.GetPixel(shot.Width \ 2, shot.Height - 5).ToArgb())
         End Using
     End Sub
