@@ -1,6 +1,7 @@
 ' Stand-in for System.Windows.Forms.DataVisualization.Charting, whose Mono assembly is an empty shell
 ' here (ChartAreas.Add throws NotImplementedException). The chart keeps its chart areas, series and
-' their points; as a renderer's stand-in it draws a plain box.
+' their points; as a renderer's stand-in it draws a plain box, once each legend that a series names is
+' found among the chart's own.
 Namespace System.Windows.Forms.DataVisualization.Charting
 
     Public Enum ChartColorPalette
@@ -61,6 +62,14 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Inherits Collection(Of ChartArea)
     End Class
 
+    Public Class Legend
+        Public Property Name As String
+    End Class
+
+    Public Class LegendCollection
+        Inherits Collection(Of Legend)
+    End Class
+
     Public Class BorderSkin
         Public Property BackColor As Color
         Public Property BorderColor As Color
@@ -71,6 +80,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Implements ISupportInitialize
         Public ReadOnly Property ChartAreas As New ChartAreaCollection
         Public ReadOnly Property Series As New SeriesCollection
+        Public ReadOnly Property Legends As New LegendCollection
         Public ReadOnly Property BorderSkin As New BorderSkin
         Public Property BorderlineColor As Color
         Public Property Palette As ChartColorPalette
@@ -81,6 +91,9 @@ Namespace System.Windows.Forms.DataVisualization.Charting
 
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
+            For Each s In Series
+                If s.Legend <> "" AndAlso Not Legends.Any(Function(l) l.Name = s.Legend) Then Throw New ArgumentException("Series '" & s.Name & "' names legend '" & s.Legend & "', which the chart does not hold.")
+            Next
             e.Graphics.DrawRectangle(SystemPens.ControlDark, 0, 0, Width - 1, Height - 1)
         End Sub
 

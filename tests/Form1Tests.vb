@@ -80,6 +80,10 @@ Public Class Form1Tests
         Assert.True(form.KryptonGroup11.Visible AndAlso form.KryptonGroup12.Visible AndAlso form.Chart1.Visible)
         Assert.Equal({"Series2", "Series5"}, form.Chart1.Series.Select(Function(s) s.Name))
         Assert.Equal(10, form.Chart1.Series(1).Points.Count)
+        Using shot As New Bitmap(form.Chart1.Width, form.Chart1.Height)
+            form.Chart1.DrawToBitmap(shot, New Rectangle(Point.Empty, shot.Size))
+            Assert.Equal(SystemColors.ControlDark.ToArgb(), shot.GetPixel(0, shot.Height \ 2).ToArgb())
+        End Using
         Assert.Equal(24, form.cbNeidentifikovanéJednotky.Items.Count)
     End Sub
 
