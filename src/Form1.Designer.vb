@@ -848,7 +848,7 @@ Partial Class Form1
         Me.cbNeidentifikovanéJednotky.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.cbNeidentifikovanéJednotky.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cbNeidentifikovanéJednotky.DropDownWidth = 48
-        Me.cbNeidentifikovanéJednotky.Items.AddRange(New Object() {"A", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.cbNeidentifikovanéJednotky.Items.AddRange(New Object() {"A", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
         Me.cbNeidentifikovanéJednotky.Location = New System.Drawing.Point(387, 11)
         Me.cbNeidentifikovanéJednotky.Name = "cbNeidentifikovanéJednotky"
         Me.cbNeidentifikovanéJednotky.Size = New System.Drawing.Size(48, 21)
@@ -1085,7 +1085,7 @@ Partial Class Form1
         '
         'ListOfDrivers
         '
-        Me.ListOfDrivers.Items.AddRange(New Object() {"C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ListOfDrivers.Items.AddRange(New Object() {"C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
         Me.ListOfDrivers.Location = New System.Drawing.Point(698, 10)
         Me.ListOfDrivers.Name = "ListOfDrivers"
         Me.ListOfDrivers.Size = New System.Drawing.Size(48, 29)
@@ -1568,7 +1568,7 @@ Partial Class Form1
         Me.KryptonComboBox5.DropDownHeight = 500
         Me.KryptonComboBox5.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.KryptonComboBox5.DropDownWidth = 20
-        Me.KryptonComboBox5.Items.AddRange(New Object() {"A", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.KryptonComboBox5.Items.AddRange(New Object() {"A", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
         Me.KryptonComboBox5.Location = New System.Drawing.Point(365, 38)
         Me.KryptonComboBox5.MaxDropDownItems = 30
         Me.KryptonComboBox5.Name = "KryptonComboBox5"
@@ -1670,7 +1670,7 @@ Partial Class Form1
         Me.KryptonComboBox4.DropDownHeight = 500
         Me.KryptonComboBox4.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.KryptonComboBox4.DropDownWidth = 20
-        Me.KryptonComboBox4.Items.AddRange(New Object() {"A", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.KryptonComboBox4.Items.AddRange(New Object() {"A", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
         Me.KryptonComboBox4.Location = New System.Drawing.Point(393, 38)
         Me.KryptonComboBox4.MaxDropDownItems = 30
         Me.KryptonComboBox4.Name = "KryptonComboBox4"
@@ -1685,7 +1685,7 @@ Partial Class Form1
         Me.KryptonComboBox3.DropDownHeight = 500
         Me.KryptonComboBox3.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.KryptonComboBox3.DropDownWidth = 20
-        Me.KryptonComboBox3.Items.AddRange(New Object() {"A", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.KryptonComboBox3.Items.AddRange(New Object() {"A", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
         Me.KryptonComboBox3.Location = New System.Drawing.Point(337, 37)
         Me.KryptonComboBox3.MaxDropDownItems = 30
         Me.KryptonComboBox3.Name = "KryptonComboBox3"
@@ -1700,7 +1700,7 @@ Partial Class Form1
         Me.KryptonComboBox2.DropDownHeight = 500
         Me.KryptonComboBox2.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.KryptonComboBox2.DropDownWidth = 20
-        Me.KryptonComboBox2.Items.AddRange(New Object() {"A", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.KryptonComboBox2.Items.AddRange(New Object() {"A", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
         Me.KryptonComboBox2.Location = New System.Drawing.Point(281, 37)
         Me.KryptonComboBox2.MaxDropDownItems = 30
         Me.KryptonComboBox2.Name = "KryptonComboBox2"
@@ -1715,7 +1715,7 @@ Partial Class Form1
         Me.KryptonComboBox1.DropDownHeight = 500
         Me.KryptonComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.KryptonComboBox1.DropDownWidth = 20
-        Me.KryptonComboBox1.Items.AddRange(New Object() {"A", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.KryptonComboBox1.Items.AddRange(New Object() {"A", "C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
         Me.KryptonComboBox1.Location = New System.Drawing.Point(225, 37)
         Me.KryptonComboBox1.MaxDropDownItems = 30
         Me.KryptonComboBox1.Name = "KryptonComboBox1"

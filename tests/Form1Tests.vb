@@ -75,7 +75,7 @@ Public Class Form1Tests
         ShowPage(form.XtraTabPage2)
         Assert.Equal({"C", "D", "E", "F"}, {form.lblDrv1.Text, form.lblDrv2.Text, form.lblDrv3.Text, form.lblDrv4.Text})
         Assert.Equal("C", form.ListOfDrivers.Items(0))
-        Assert.Equal(23, form.ListOfDrivers.Items.Count)
+        Assert.Equal(24, form.ListOfDrivers.Items.Count)
         Assert.Equal("Detaily jednotky", form.KryptonLabel42.Text)
         Assert.True(form.KryptonGroup11.Visible AndAlso form.KryptonGroup12.Visible AndAlso form.Chart1.Visible)
         Assert.Equal({"Series2", "Series5"}, form.Chart1.Series.Select(Function(s) s.Name))
@@ -84,7 +84,7 @@ Public Class Form1Tests
             form.Chart1.DrawToBitmap(shot, New Rectangle(Point.Empty, shot.Size))
             Assert.Equal(SystemColors.ControlDark.ToArgb(), shot.GetPixel(0, shot.Height \ 2).ToArgb())
         End Using
-        Assert.Equal(24, form.cbNeidentifikovanéJednotky.Items.Count)
+        Assert.Equal(25, form.cbNeidentifikovanéJednotky.Items.Count)
     End Sub
 
     <Fact>
