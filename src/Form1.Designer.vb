@@ -90,7 +90,7 @@ Partial Class Form1
         Me.lblDrv2 = New ComponentFactory.Krypton.Toolkit.KryptonLabel
         Me.lblDrv1 = New ComponentFactory.Krypton.Toolkit.KryptonLabel
         Me.KryptonLabel37 = New ComponentFactory.Krypton.Toolkit.KryptonLabel
-        Me.ListOfDrivers = New ComponentFactory.Krypton.Toolkit.KryptonListBox
+        Me.ListOfDrives = New ComponentFactory.Krypton.Toolkit.KryptonListBox
         Me.KryptonLabel38 = New ComponentFactory.Krypton.Toolkit.KryptonLabel
         Me.TabActivation = New DevExpress.XtraTab.XtraTabPage
         Me.KryptonGroup7 = New ComponentFactory.Krypton.Toolkit.KryptonGroup
@@ -632,7 +632,7 @@ Partial Class Form1
         Me.XtraTabPage2.Controls.Add(Me.KryptonLabel41)
         Me.XtraTabPage2.Controls.Add(Me.pbPrůběhZískávání)
         Me.XtraTabPage2.Controls.Add(Me.KryptonGroup10)
-        Me.XtraTabPage2.Controls.Add(Me.ListOfDrivers)
+        Me.XtraTabPage2.Controls.Add(Me.ListOfDrives)
         Me.XtraTabPage2.Controls.Add(Me.KryptonLabel38)
         Me.XtraTabPage2.Image = CType(resources.GetObject("XtraTabPage2.Image"), System.Drawing.Image)
         Me.XtraTabPage2.Name = "XtraTabPage2"
@@ -1083,15 +1083,15 @@ Partial Class Form1
         Me.KryptonLabel37.TabIndex = 4
         Me.KryptonLabel37.Values.Text = "Rychlý přehled využití"
         '
-        'ListOfDrivers
+        'ListOfDrives
         '
-        Me.ListOfDrivers.Items.AddRange(New Object() {"C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
-        Me.ListOfDrivers.Location = New System.Drawing.Point(698, 10)
-        Me.ListOfDrivers.Name = "ListOfDrivers"
-        Me.ListOfDrivers.Size = New System.Drawing.Size(48, 29)
-        Me.ListOfDrivers.TabIndex = 15
-        Me.ListOfDrivers.TabStop = False
-        Me.ListOfDrivers.Visible = False
+        Me.ListOfDrives.Items.AddRange(New Object() {"C", "D", "E", "F", "G", "H", "I", "J", "K", "L", "M", "N", "O", "P", "Q", "R", "S", "T", "U", "V", "W", "X", "Y", "Z"})
+        Me.ListOfDrives.Location = New System.Drawing.Point(698, 10)
+        Me.ListOfDrives.Name = "ListOfDrives"
+        Me.ListOfDrives.Size = New System.Drawing.Size(48, 29)
+        Me.ListOfDrives.TabIndex = 15
+        Me.ListOfDrives.TabStop = False
+        Me.ListOfDrives.Visible = False
         '
         'KryptonLabel38
         '

@@ -29,7 +29,7 @@ Partial Class Form1
     Friend WithEvents lblDrv1 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents KryptonLabel37 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents KryptonLabel38 As ComponentFactory.Krypton.Toolkit.KryptonLabel
-    Friend WithEvents ListOfDrivers As ComponentFactory.Krypton.Toolkit.KryptonListBox
+    Friend WithEvents ListOfDrives As ComponentFactory.Krypton.Toolkit.KryptonListBox
     Friend WithEvents ProgressBarControl4 As DevExpress.XtraEditors.ProgressBarControl
     Friend WithEvents lblDrv4 As ComponentFactory.Krypton.Toolkit.KryptonLabel
     Friend WithEvents ProgressBarControl3 As DevExpress.XtraEditors.ProgressBarControl
